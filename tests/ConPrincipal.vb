@@ -8,7 +8,6 @@ Public MustInherit Class ConPrincipal
     Protected ReadOnly Form As New AurigaDemo.Principal
 
     Protected Sub New()
-        Cursor.Position = Point.Empty
         Form.Show()
         Application.DoEvents()
     End Sub

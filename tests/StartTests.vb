@@ -27,4 +27,14 @@ Public Class StartTests
         Assert.Equal("3 X 4 = 12", tablas(2)(3))
     End Sub
 
+    <Fact>
+    Public Sub ExitClosesTheWindowAndEndsTheProgram()
+        Dim principal As AurigaDemo.Principal = Nothing
+        Assert.True(Ejecutar(Sub(f)
+                                 principal = f
+                                 f.ExitToolStripMenuItem.PerformClick()
+                             End Sub))
+        Assert.True(principal.IsDisposed)
+    End Sub
+
 End Class

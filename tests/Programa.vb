@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Runs the program's own forms as the program joins them: My.Application for the start, the
-''' default instances (My.Forms) for MensajeForm and About, and each event raised through the
-''' control's own On... method, so that the Handles clauses of Principal answer it.
+''' default instance (My.Forms) of MensajeForm, and each event raised through the control's own
+''' On... method, so that the Handles clauses of Principal answer it.
 ''' </summary>
 Friend Module Programa
 
@@ -16,10 +16,10 @@ Friend Module Programa
         objeto.GetType().GetMethod("On" & evento, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(objeto, New Object() {e})
     End Sub
 
-    ''' <summary>Processes the window messages and timers for the given milliseconds, or until hecho is true.</summary>
-    Friend Sub Esperar(ByVal ms As Integer, Optional ByVal hecho As Func(Of Boolean) = Nothing)
+    ''' <summary>Processes the window messages and timers until hecho is true, for ms milliseconds at most.</summary>
+    Friend Sub Esperar(ByVal ms As Integer, ByVal hecho As Func(Of Boolean))
         Dim fin = Date.Now.AddMilliseconds(ms)
-        Do While Date.Now < fin AndAlso (hecho Is Nothing OrElse Not hecho())
+        Do While Date.Now < fin AndAlso Not hecho()
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop

@@ -92,16 +92,12 @@ Public Class Principal
             End If
 
             If ub2.Checked = True Then
-                Dim Aleatorio As Random
-                Aleatorio = New Random
                 ' Width 1000 and height 600 give (500, 300). CInt rounds the floating-point
                 ' halves.
                 MensajeForm.Location = New Point(CInt(width / 2), CInt(height / 2))
             End If
 
             If ub3.Checked = True Then
-                Dim Aleatorio As Random
-                Aleatorio = New Random
                 ' Places the message 30 pixels above the lowest position that still fits on
                 ' screen.
                 MensajeForm.Location = New Point(width, height - 30)

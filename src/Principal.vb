@@ -71,7 +71,7 @@ Public Class Principal
             ' the second message on, e.g. Tem 5 gives 5000 ms.
             Activo.Interval = Convert.ToInt32(Tem.Value * 1000)
 
-            MensajeForm.MensajeTexto.Text = smx(msac).ToString
+            MensajeForm.MensajeTexto.Text = smx(msac)
 
             MensajeForm.MensajeTexto.Font = ConfText.Font
             MensajeForm.MensajeTexto.ForeColor = ConfColor.Color
@@ -111,7 +111,7 @@ Public Class Principal
             If msac >= (msmx - 1) Then
                 msac = 0
             Else
-                msac = (msac + 1)
+                msac += 1
             End If
         End If
     End Sub

@@ -32,33 +32,33 @@ Public Class Principal
     ''' listed but never shown.
     ''' </summary>
     Private Sub Activo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Activo.Tick
-        Dim smx As New List(Of String)
+        Dim mensajes As New List(Of String)
 
         If tb1.CheckedItems.Count <> 0 Then
-            For setCount = 0 To tb1.CheckedItems.Count - 1
-                smx.Add(tb1.CheckedItems(setCount).ToString)
+            For i = 0 To tb1.CheckedItems.Count - 1
+                mensajes.Add(tb1.CheckedItems(i).ToString)
             Next
         End If
 
         If tb2.CheckedItems.Count <> 0 Then
-            For setCount = 0 To tb2.CheckedItems.Count - 1
-                smx.Add(tb2.CheckedItems(setCount).ToString)
+            For i = 0 To tb2.CheckedItems.Count - 1
+                mensajes.Add(tb2.CheckedItems(i).ToString)
             Next
         End If
 
         If tb5.CheckedItems.Count <> 0 Then
-            For setCount = 0 To tb5.CheckedItems.Count - 1
-                smx.Add(tb5.CheckedItems(setCount).ToString)
+            For i = 0 To tb5.CheckedItems.Count - 1
+                mensajes.Add(tb5.CheckedItems(i).ToString)
             Next
         End If
 
         If tb10.CheckedItems.Count <> 0 Then
-            For setCount = 0 To tb10.CheckedItems.Count - 1
-                smx.Add(tb10.CheckedItems(setCount).ToString)
+            For i = 0 To tb10.CheckedItems.Count - 1
+                mensajes.Add(tb10.CheckedItems(i).ToString)
             Next
         End If
 
-        msmx = smx.Count
+        msmx = mensajes.Count
 
         MensajeForm.MensajeTexto.Text = ""
 
@@ -71,7 +71,7 @@ Public Class Principal
             ' the second message on, e.g. Tem 5 gives 5000 ms.
             Activo.Interval = Convert.ToInt32(Tem.Value * 1000)
 
-            MensajeForm.MensajeTexto.Text = smx(msac)
+            MensajeForm.MensajeTexto.Text = mensajes(msac)
 
             MensajeForm.MensajeTexto.Font = ConfText.Font
             MensajeForm.MensajeTexto.ForeColor = ConfColor.Color
